@@ -1,0 +1,21 @@
+' The start of these libraries: calls one part once, as a COM client would, and prints what comes back.
+Module Example
+    Sub Main(ByVal args() As String)
+        Select Case args(0)
+            Case "attach" ' attach in.pdf out.pdf file...
+                Dim pdf As Object = CreateObject("attachPDF.attachPDF")
+                pdf.File_Open(args(1), args(2))
+                For Each f As String In args.Skip(3)
+                    pdf.File_Attachment(f, IO.Path.GetFileName(f))
+                Next
+                pdf.File_Close()
+                Console.WriteLine(args(2))
+            Case "pass" ' pass in.pdf out.pdf password dll-password [print]
+                Console.WriteLine(CreateObject("BelleraPdfPass.BelleraPdfPass").SetPassword(args(1), args(2), args(3), args(4), "", args.Length < 6 OrElse CBool(args(5))))
+            Case "mail" ' mail unlock-code smtp-host port user pwd from to subject body
+                Dim m As Object = CreateObject("ZENVIBEX.ClsZENVIBEX")
+                Console.WriteLine(m.ConfigureAc(args(1), args(7), args(2), args(4), args(5), CInt(args(3)), False, args(7)))
+                Console.WriteLine(m.SendMail(args(9), False, args(10), "", "", args(8), "", "", 0))
+        End Select
+    End Sub
+End Module

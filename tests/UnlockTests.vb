@@ -1,0 +1,22 @@
+Imports System.IO
+Imports Xunit
+
+' The parts whose jobs stand behind an unlock code: each shows the refusal.
+Public Class UnlockTests
+    <Fact>
+    Public Sub SetPassword_with_a_wrong_DLL_password_gives_False_and_writes_nothing()
+        Dim src As String = NewPdf("secret")
+        Dim target As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+        Dim p As New BelleraPdfPass.BelleraPdfPass
+        Assert.False(p.SetPassword(src, target, "open", "wrong"))
+        Assert.False(File.Exists(target))
+    End Sub
+
+    <Fact>
+    Public Sub SendMail_is_refused_before_and_after_a_wrong_ConfigureAc()
+        Dim m As New ZENVIBEX.ClsZENVIBEX
+        Assert.Equal("-1", m.SendMail("s", False, "b", "", "", "a@localhost", "", "", 0))
+        Assert.Equal("-1", m.ConfigureAc("wrong", "Me", "localhost", "u", "p", 25, False, "me@localhost"))
+        Assert.Equal("-1", m.SendMail("s", False, "b", "", "", "a@localhost", "", "", 0))
+    End Sub
+End Class
