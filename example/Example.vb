@@ -10,6 +10,9 @@ Module Example
                 Next
                 pdf.File_Close()
                 Console.WriteLine(args(2))
+            Case "html" ' html in.html out.html
+                CreateObject("NORRIDEX.NORRIDEX").GetNewHtml(args(1), args(2))
+                Console.WriteLine(IO.File.ReadAllText(args(2)))
             Case "pass" ' pass in.pdf out.pdf password dll-password [print]
                 Console.WriteLine(CreateObject("BelleraPdfPass.BelleraPdfPass").SetPassword(args(1), args(2), args(3), args(4), "", args.Length < 6 OrElse CBool(args(5))))
             Case "mail" ' mail unlock-code smtp-host port user pwd from to subject body
