@@ -10,6 +10,14 @@ Module Example
                 Next
                 pdf.File_Close()
                 Console.WriteLine(args(2))
+            Case "ftp" ' ftp host user pwd local remote-dir
+                Dim f As Object = CreateObject("DORDETO.DORDETO")
+                Console.WriteLine(f.FTPConnect(args(1), args(2), args(3)))
+                Dim dir As String = f.FTPGetCurDir()
+                f.FTPMakeDir(args(5), dir)
+                f.FTPPutFile(args(4), dir & "/" & args(5) & "/" & IO.Path.GetFileName(args(4)))
+                Console.WriteLine(dir)
+                f.FTPClose()
             Case "html" ' html in.html out.html
                 CreateObject("NORRIDEX.NORRIDEX").GetNewHtml(args(1), args(2))
                 Console.WriteLine(IO.File.ReadAllText(args(2)))
