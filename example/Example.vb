@@ -10,6 +10,11 @@ Module Example
                 Next
                 pdf.File_Close()
                 Console.WriteLine(args(2))
+            Case "certinfo" ' certinfo unlock-code file.pfx password field
+                Dim c As Object = CreateObject("BELLERACertInfo.ClsCertMain")
+                c.InitData(args(1))
+                Console.WriteLine(c.SelectCertificate1(args(2), args(3)))
+                Console.WriteLine(c.GetMiscInfo("SUB", args(4)))
             Case "ftp" ' ftp host user pwd local remote-dir
                 Dim f As Object = CreateObject("DORDETO.DORDETO")
                 Console.WriteLine(f.FTPConnect(args(1), args(2), args(3)))

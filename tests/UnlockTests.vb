@@ -13,6 +13,16 @@ Public Class UnlockTests
     End Sub
 
     <Fact>
+    Public Sub ClsCertMain_refuses_every_job_after_a_wrong_InitData()
+        Dim c As New BELLERACertInfo.ClsCertMain
+        c.InitData("wrong")
+        Assert.Equal("-1", c.SelectCertificate1(NewPdf("not a pfx"), "pw"))
+        Assert.Equal("-1", c.SelectCertificate2(0))
+        Assert.Equal(-1, c.GetStoreCertCount())
+        Assert.Equal("-1", c.GetMiscInfo("SUB", "CN"))
+    End Sub
+
+    <Fact>
     Public Sub SendMail_is_refused_before_and_after_a_wrong_ConfigureAc()
         Dim m As New ZENVIBEX.ClsZENVIBEX
         Assert.Equal("-1", m.SendMail("s", False, "b", "", "", "a@localhost", "", "", 0))

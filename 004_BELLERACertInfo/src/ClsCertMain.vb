@@ -52,7 +52,8 @@ Public Class ClsCertMain
         Try
             Dim store As Pkcs12Store
             [Alias] = ""
-            store = New Pkcs12Store(New FileStream(CertFl, FileMode.Open, FileAccess.Read), CType(CertPwd, Char()))
+            store = New Pkcs12StoreBuilder().Build()
+            store.Load(New FileStream(CertFl, FileMode.Open, FileAccess.Read), CType(CertPwd, Char()))
             Dim enumerator As System.Collections.IEnumerator
             enumerator = store.Aliases.GetEnumerator
 
@@ -157,8 +158,8 @@ Label1:
 
     Public Function GetMiscInfo(ByVal InfTyp As String, ByVal InfFld As String) As String
         Dim RetStr As String = ""
-        Dim retar As ArrayList
-        Dim r2ar As ArrayList
+        Dim retar As IList
+        Dim r2ar As IList
         Dim i As Integer
 
         If LicInf <> "DARETOCRACKME!" Then
