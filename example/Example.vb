@@ -26,6 +26,13 @@ Module Example
             Case "html" ' html in.html out.html
                 CreateObject("NORRIDEX.NORRIDEX").GetNewHtml(args(1), args(2))
                 Console.WriteLine(IO.File.ReadAllText(args(2)))
+            Case "pdfform" ' pdfform file.pdf field
+                Dim d As Object = CreateObject("DalleRex.DalleRex")
+                Console.WriteLine(d.GetForm(args(1)))
+                Console.WriteLine(d.GetField(args(1), args(2)))
+            Case "xfa" ' xfa file.pdf out.xml
+                CreateObject("DalleRex.DalleRex").GetPdfToXml(args(1), args(2))
+                Console.WriteLine(args(2))
             Case "pass" ' pass in.pdf out.pdf password dll-password [print]
                 Console.WriteLine(CreateObject("BelleraPdfPass.BelleraPdfPass").SetPassword(args(1), args(2), args(3), args(4), "", args.Length < 6 OrElse CBool(args(5))))
             Case "mail" ' mail unlock-code smtp-host port user pwd from to subject body

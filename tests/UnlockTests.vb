@@ -23,6 +23,19 @@ Public Class UnlockTests
     End Sub
 
     <Fact>
+    Public Sub DalleRex_refuses_signing_and_certificate_jobs_after_a_wrong_InitData()
+        Dim d As New DalleRex.DalleRex
+        Dim src As String = NewPdf("to sign"), target As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+        d.InitData("wrong")
+        Assert.Equal("-1", d.SelectCertificate1(src, "pw"))
+        Assert.Equal("-1", d.SignDoc1("sig1", src, target, "r", "c", "l"))
+        Assert.Equal("-1", d.SelectCertificate2("n", "e", "1"))
+        Assert.Equal("-1", d.SignDoc2("sig1", src, target, "r", "c", "l"))
+        Assert.Equal("-1", d.GetMiscInfo("SUB", "CN"))
+        Assert.False(File.Exists(target))
+    End Sub
+
+    <Fact>
     Public Sub SendMail_is_refused_before_and_after_a_wrong_ConfigureAc()
         Dim m As New ZENVIBEX.ClsZENVIBEX
         Assert.Equal("-1", m.SendMail("s", False, "b", "", "", "a@localhost", "", "", 0))

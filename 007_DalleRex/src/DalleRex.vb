@@ -36,7 +36,7 @@ Public Class DalleRex
     Private chain1() As X509.X509Certificate
     Private CertSel2 As Boolean
     Private chain2() As X509.X509Certificate
-    Private card2 As Security.Cryptography.X509Certificates.X509Certificate2
+    Private card2 As System.Security.Cryptography.X509Certificates.X509Certificate2
     '
     '   Initialization
     '
@@ -80,10 +80,10 @@ Public Class DalleRex
         Try
             Dim reader As PdfReader = New PdfReader(inputPDF)
             Dim fs As FileStream = New FileStream(OutputPDF, FileMode.Create, FileAccess.Write)
-            Dim stamper As iTextSharp.text.pdf.PdfStamper = PdfStamper.CreateSignature(reader, fs, "\"c, "\0", True)
+            Dim stamper As iTextSharp.text.pdf.PdfStamper = PdfStamper.CreateSignature(reader, fs, "\"c, Nothing, True)
             Dim appearance As PdfSignatureAppearance = stamper.SignatureAppearance
             appearance.SetVisibleSignature(FldName)     ' ("sig1")
-            appearance.SetCrypto(akp1, chain1, Nothing, PdfSignatureAppearance.WINCER_SIGNED)
+            appearance.SetCrypto(akp1, chain1, Nothing, PdfSignatureAppearance.WincerSigned)
             appearance.SignDate = Date.Now
             appearance.Reason = SigReason
             appearance.Contact = SigContact
@@ -120,7 +120,8 @@ Public Class DalleRex
         keyEnt = ""
         Try
 
-            store = New Pkcs.Pkcs12Store(New FileStream(CertFl, FileMode.Open, FileAccess.Read), CType(CertPwd, Char()))
+            store = New Pkcs.Pkcs12StoreBuilder().Build()
+            store.Load(New FileStream(CertFl, FileMode.Open, FileAccess.Read), CType(CertPwd, Char()))
             enumerator = store.Aliases.GetEnumerator()
 
             While enumerator.MoveNext
@@ -169,7 +170,7 @@ Public Class DalleRex
 
             Dim reader As PdfReader = New PdfReader(inputPDF)
             Dim fs As FileStream = New FileStream(OutputPDF, FileMode.Create, FileAccess.Write)
-            Dim stamper As iTextSharp.text.pdf.PdfStamper = PdfStamper.CreateSignature(reader, fs, "\"c, "\0", True)
+            Dim stamper As iTextSharp.text.pdf.PdfStamper = PdfStamper.CreateSignature(reader, fs, "\"c, Nothing, True)
             Dim appearance As PdfSignatureAppearance = stamper.SignatureAppearance
             appearance.SetVisibleSignature(FldName)     ' ("sig1")
             appearance.SetCrypto(Nothing, chain2, Nothing, Nothing)
@@ -179,7 +180,7 @@ Public Class DalleRex
             appearance.Location = SigLocation
             appearance.Acro6Layers = True
             appearance.Render = PdfSignatureAppearance.SignatureRender.NameAndDescription
-            Dim dg As New PdfSignature(PdfName.ADOBE_PPKMS, PdfName.ADBE_PKCS7_SHA1)
+            Dim dg As New PdfSignature(PdfName.AdobePpkms, PdfName.AdbePkcs7Sha1)
             dg.Date = New PdfDate(appearance.SignDate)
             dg.Name = PdfPKCS7.GetSubjectFields(chain2(0)).GetField("CN")
             If appearance.Reason <> "" Then
@@ -192,7 +193,7 @@ Public Class DalleRex
                 dg.Contact = appearance.Contact
             End If
             appearance.CryptoDictionary = dg
-            Dim exc As New Hashtable
+            Dim exc As New System.util.NullValueDictionary(Of PdfName, Integer)
             exc(PdfName.CONTENTS) = 8002
             appearance.PreClose(exc)
             Dim sh As Integer = 0
@@ -227,9 +228,9 @@ Public Class DalleRex
     '   - 1 = Normal ending
     '
     Public Function SelectCertificate2(ByVal Nm As String, ByVal emal As String, ByVal sno As String) As String
-        Dim store As Security.Cryptography.X509Certificates.X509Store
-        Dim certs As Security.Cryptography.X509Certificates.X509Certificate2Collection
-        Dim msCert As Security.Cryptography.X509Certificates.X509Certificate2Enumerator
+        Dim store As System.Security.Cryptography.X509Certificates.X509Store
+        Dim certs As System.Security.Cryptography.X509Certificates.X509Certificate2Collection
+        Dim msCert As System.Security.Cryptography.X509Certificates.X509Certificate2Enumerator
         Dim i As Integer
         '
         SelectCertificate2 = ""
@@ -243,7 +244,6 @@ Public Class DalleRex
             store = New X509Store(StoreName.My, StoreLocation.CurrentUser)
             store.Open(OpenFlags.ReadOnly)
             certs = store.Certificates
-            store.Close()
             i = 0
             msCert = certs.GetEnumerator
             While msCert.MoveNext
@@ -255,6 +255,7 @@ Public Class DalleRex
                     Exit While
                 End If
             End While
+            store.Close()
             If i = 0 Then card2 = Nothing
             If card2 Is Nothing Then
                 SelectCertificate2 = "-2"
@@ -336,7 +337,7 @@ Public Class DalleRex
         'Create a PDFReader object to read from a PDF template file.
         '
         Dim reader As PdfReader = New PdfReader(strFile)
-        Dim ardf As ArrayList = reader.AcroForm.Fields
+        Dim ardf As IList = reader.AcroForm.Fields
 
         Dim strRet As String = ""
         '
@@ -364,10 +365,10 @@ GoErr:
         'Create a PDFReader object to read from a PDF template file.
         '
         Dim reader As PdfReader = New PdfReader(strFile)
-        Dim ardf As ArrayList = reader.AcroForm.Fields
+        Dim ardf As IList = reader.AcroForm.Fields
         Dim strRet As String = ""
         Dim i As Integer
-        Dim de As DictionaryEntry
+        Dim de As KeyValuePair(Of PdfName, PdfObject)
         Dim fd As PRAcroForm.FieldInformation
         Dim dct As PdfDictionary
         Dim b() As Byte
@@ -377,7 +378,7 @@ GoErr:
         Dim fldn As String
         Dim retVal As String
 
-        For i = 1 To ardf.Count - 1
+        For i = 0 To ardf.Count - 1
             fd = CType(ardf.Item(i), PRAcroForm.FieldInformation)
             dct = fd.Info
             retVal = ""
