@@ -26,6 +26,22 @@ Module Example
             Case "html" ' html in.html out.html
                 CreateObject("NORRIDEX.NORRIDEX").GetNewHtml(args(1), args(2))
                 Console.WriteLine(IO.File.ReadAllText(args(2)))
+            Case "prefill" ' prefill cin|din|srn key [reason]
+                Dim p As Object = CreateObject("BrireNex.Prefill")
+                Dim getters() As String = {"getName", "getAddress", "getEmail", "getGovernmentOrNot", "getPhone", "getPublicOrPrivate", "getROCCode", "getState", "getSubCategory", "getIncDate"}
+                Select Case args(1)
+                    Case "cin"
+                        Console.WriteLine(p.setCIN(args(2)))
+                    Case "din"
+                        Console.WriteLine(p.setDIN(args(2)))
+                        getters = {"getDName", "getDFathName", "getDdob", "getDInTaxPAN", "getDNationality", "getDPassportNo", "getDVoterIdCardNo", "getDAddress", "getDFName", "getDMName", "getDLName"}
+                    Case "srn"
+                        Console.WriteLine(p.setRSRN(args(2), args.ElementAtOrDefault(3)))
+                        getters = {"getServiceDesc", "getDateOfFiling", "getModeOfPayment", "getDateOfDeposit", "getTotalAmtOfFees", "getStatusOfSRN", "getDateofStatus"}
+                End Select
+                For Each getter As String In getters
+                    Console.WriteLine(getter & ": " & CallByName(p, getter, CallType.Method))
+                Next
             Case "pdfform" ' pdfform file.pdf field
                 Dim d As Object = CreateObject("DalleRex.DalleRex")
                 Console.WriteLine(d.GetForm(args(1)))

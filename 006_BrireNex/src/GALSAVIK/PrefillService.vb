@@ -115,4 +115,31 @@ Namespace GALSAVIK
         End Function
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub getPrifillDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As getPrifillDetailsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class getPrifillDetailsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As prefillResponseDTO
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),prefillResponseDTO)
+            End Get
+        End Property
+    End Class
+    
 End Namespace

@@ -26,5 +26,15 @@ Namespace My
                 Return CType(Me("BrireNex_BELLERA_PrefillServiceService"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mca.gov.in/DCAPortalWeb/services/PrefillService")>  _
+        Public ReadOnly Property BrireNex_GALSAVIK_PrefillService() As String
+            Get
+                Return CType(Me("BrireNex_GALSAVIK_PrefillService"),String)
+            End Get
+        End Property
     End Class
 End Namespace
