@@ -53,8 +53,8 @@ Module Example
                 Console.WriteLine(CreateObject("BelleraPdfPass.BelleraPdfPass").SetPassword(args(1), args(2), args(3), args(4), "", args.Length < 6 OrElse CBool(args(5))))
             Case "mail" ' mail unlock-code smtp-host port user pwd from to subject body
                 Dim m As Object = CreateObject("ZENVIBEX.ClsZENVIBEX")
-                Console.WriteLine(m.ConfigureAc(args(1), args(7), args(2), args(4), args(5), CInt(args(3)), False, args(7)))
-                Console.WriteLine(m.SendMail(args(9), False, args(10), "", "", args(8), "", "", 0))
+                Console.WriteLine(m.ConfigureAc(args(1), args(6), args(2), args(4), args(5), CInt(args(3)), False, args(6)))
+                Console.WriteLine(m.SendMail(args(8), False, args(9), "", "", args(7), "", "", 0))
         End Select
     End Sub
 End Module
