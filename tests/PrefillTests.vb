@@ -92,6 +92,9 @@ Public Class PrefillTests
     <Fact>
     Public Sub The_proxies_other_calls_are_answered_from_the_data_file()
         Const Url As String = "http://localhost:8765/PrefillService"
+        ' With no address configured, the proxies reach the service over TLS.
+        Assert.StartsWith("https://", New PrefillServiceService().Url)
+        Assert.StartsWith("https://", New BrireNex.GALSAVIK.PrefillService().Url)
         Dim serv As New PrefillServiceService With {.Url = Url}
         Assert.Equal("Delhi Chemicals Limited", serv.getCompanyNameAsString("L24110DL1990PLC654321"))
 

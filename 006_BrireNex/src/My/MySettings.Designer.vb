@@ -20,7 +20,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mca.gov.in/DCAPortalWeb/services/PrefillService")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.mca.gov.in/DCAPortalWeb/services/PrefillService")>  _
         Public ReadOnly Property BrireNex_BELLERA_PrefillServiceService() As String
             Get
                 Return CType(Me("BrireNex_BELLERA_PrefillServiceService"),String)
@@ -30,7 +30,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mca.gov.in/DCAPortalWeb/services/PrefillService")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.mca.gov.in/DCAPortalWeb/services/PrefillService")>  _
         Public ReadOnly Property BrireNex_GALSAVIK_PrefillService() As String
             Get
                 Return CType(Me("BrireNex_GALSAVIK_PrefillService"),String)
