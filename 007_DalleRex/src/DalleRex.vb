@@ -180,7 +180,7 @@ Public Class DalleRex
             appearance.Location = SigLocation
             appearance.Acro6Layers = True
             appearance.Render = PdfSignatureAppearance.SignatureRender.NameAndDescription
-            Dim dg As New PdfSignature(PdfName.AdobePpkms, PdfName.AdbePkcs7Sha1)
+            Dim dg As New PdfSignature(PdfName.AdobePpkms, PdfName.AdbePkcs7Detached)
             dg.Date = New PdfDate(appearance.SignDate)
             dg.Name = PdfPKCS7.GetSubjectFields(chain2(0)).GetField("CN")
             If appearance.Reason <> "" Then
@@ -198,16 +198,15 @@ Public Class DalleRex
             appearance.PreClose(exc)
             Dim sh As Integer = 0
             Dim buf(8191) As Byte
-            Dim md5 As HashAlgorithm = New SHA1CryptoServiceProvider()
+            Dim content As New MemoryStream()
             Dim s As Stream = appearance.RangeStream
             sh = 0
             While True
                 sh = s.Read(buf, 0, 8192)
                 If (sh <= 0) Then Exit While
-                md5.TransformBlock(buf, 0, sh, buf, 0)
+                content.Write(buf, 0, sh)
             End While
-            md5.TransformFinalBlock(buf, 0, 0)
-            Dim msg As Byte() = SignMsg(md5.Hash, card2, False)
+            Dim msg As Byte() = SignMsg(content.ToArray(), card2, True)
             Dim dic As New PdfDictionary()
             Dim out(3999) As Byte
             Array.Copy(msg, 0, out, 0, msg.Length)
@@ -280,6 +279,7 @@ Public Class DalleRex
         Dim signedCms As New SignedCms(contentInfo, detached)
         Dim cmsSigner As CmsSigner = New CmsSigner(signercert)
         cmsSigner.IncludeOption = X509IncludeOption.EndCertOnly
+        cmsSigner.DigestAlgorithm = New Oid("2.16.840.1.101.3.4.2.1")     '   SHA-256
         signedCms.ComputeSignature(cmsSigner, False)
         '
         '   Sign the PKCS #7 message.
