@@ -77,9 +77,10 @@ Public Class DalleRex
             SignDoc1 = "-2"
             Exit Function
         End If
+        Dim fs As FileStream = Nothing
         Try
             Dim reader As PdfReader = New PdfReader(inputPDF)
-            Dim fs As FileStream = New FileStream(OutputPDF, FileMode.Create, FileAccess.Write)
+            fs = New FileStream(OutputPDF, FileMode.Create, FileAccess.Write)
             Dim stamper As iTextSharp.text.pdf.PdfStamper = PdfStamper.CreateSignature(reader, fs, "\"c, Nothing, True)
             Dim appearance As PdfSignatureAppearance = stamper.SignatureAppearance
             appearance.SetVisibleSignature(FldName)     ' ("sig1")
@@ -94,6 +95,9 @@ Public Class DalleRex
         Catch e As Exception
             SignDoc1 = "-3"
             Exit Function
+        Finally
+            '   The stamper does not close the stream it writes to, on success or on error
+            If fs IsNot Nothing Then fs.Close()
         End Try
         SignDoc1 = "1"
     End Function
@@ -166,10 +170,11 @@ Public Class DalleRex
             SignDoc2 = "-2"
             Exit Function
         End If
+        Dim fs As FileStream = Nothing
         Try
 
             Dim reader As PdfReader = New PdfReader(inputPDF)
-            Dim fs As FileStream = New FileStream(OutputPDF, FileMode.Create, FileAccess.Write)
+            fs = New FileStream(OutputPDF, FileMode.Create, FileAccess.Write)
             Dim stamper As iTextSharp.text.pdf.PdfStamper = PdfStamper.CreateSignature(reader, fs, "\"c, Nothing, True)
             Dim appearance As PdfSignatureAppearance = stamper.SignatureAppearance
             appearance.SetVisibleSignature(FldName)     ' ("sig1")
@@ -216,6 +221,9 @@ Public Class DalleRex
         Catch e As Exception
             SignDoc2 = "-3"
             Exit Function
+        Finally
+            '   The stamper does not close the stream it writes to, on success or on error
+            If fs IsNot Nothing Then fs.Close()
         End Try
         SignDoc2 = "1"
     End Function
