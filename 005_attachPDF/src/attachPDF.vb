@@ -15,9 +15,10 @@ Public Class attachPDF
 
     ''' <summary>
     ''' Holds the open target between COM calls. File_Open must run first, and opening again
-    ''' replaces it without closing the previous one.
+    ''' closes the previous one first, as File_Close does.
     ''' </summary>
     Dim stamper As PdfStamper
+    Dim target As FileStream
 
     ' A creatable COM class must have a Public Sub New() 
     ' with no parameters, otherwise, the class will not be 
@@ -28,15 +29,25 @@ Public Class attachPDF
     End Sub
 
     Public Sub File_Open(ByVal srcfile As String, ByVal destfile As String)
+        If stamper IsNot Nothing Then File_Close()
         Dim reader As New PdfReader(srcfile)
         ' Append mode writes the copy as the source bytes plus an incremental update. The
-        ' output stream stays open until File_Close.
-        stamper = New PdfStamper(reader, New FileStream(destfile, FileMode.Create), "/"c, True)
-        reader.Close()
+        ' output stream stays open until File_Close, and the stamper closes the reader there.
+        target = New FileStream(destfile, FileMode.Create)
+        Try
+            stamper = New PdfStamper(reader, target, "/"c, True)
+        Catch
+            ' No stamper took them, so they are closed here.
+            target.Close()
+            reader.Close()
+            Throw
+        End Try
     End Sub
 
     Public Sub File_Close()
         stamper.Close()
+        ' The stamper does not close the stream it writes to.
+        target.Close()
     End Sub
 
     Public Sub File_Attachment(ByVal atchfile As String, ByVal desc As String)
