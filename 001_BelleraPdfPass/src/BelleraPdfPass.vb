@@ -16,6 +16,7 @@ Public Class BelleraPdfPass
         On Error GoTo L0
         Dim objPdfReader As PdfReader
         Dim StampObj As PdfStamper
+        Dim TargStream As FileStream
 
 
         ' The argument is reversed before the comparison, and a mismatch returns False before any
@@ -27,7 +28,8 @@ Public Class BelleraPdfPass
 
         objPdfReader = New PdfReader(SrcFL)
         ' FileMode.Create overwrites an existing target file.
-        StampObj = New PdfStamper(objPdfReader, New FileStream(TargFL, FileMode.Create))
+        TargStream = New FileStream(TargFL, FileMode.Create)
+        StampObj = New PdfStamper(objPdfReader, TargStream)
         If PrintFlag = True Then
             ' An empty AdminPass makes the owner password equal to the open password.
             StampObj.SetEncryption(PdfWriter.ENCRYPTION_AES_128, Pass, IIf(AdminPass = "", Pass, AdminPass), PdfWriter.ALLOW_PRINTING)
@@ -35,11 +37,14 @@ Public Class BelleraPdfPass
             StampObj.SetEncryption(PdfWriter.ENCRYPTION_AES_128, Pass, IIf(AdminPass = "", Pass, AdminPass), 1)
         End If
         StampObj.Close()
+        ' The stamper does not close the stream it writes to.
+        TargStream.Close()
         SetPassword = True
         Exit Function
 L0:
         ' Any error jumps here and is reported only as False.
         If StampObj IsNot Nothing Then StampObj.Close()
+        If TargStream IsNot Nothing Then TargStream.Close()
         SetPassword = False
         Exit Function
     End Function
