@@ -47,7 +47,7 @@ Imports System.Net.Mail
         Dim pengulangan As Integer
         Dim EmlTujuan() As String
         Dim NmTujuan() As String
-        Dim Pesan As MailMessage
+        Dim Pesan As MailMessage = Nothing
 
         SendMail = ""
         ' Returns "-1" until ConfigureAc has returned "1".
@@ -113,6 +113,9 @@ Imports System.Net.Mail
             SendMail = "SUCCESS"
         Catch ex As Exception
             SendMail = "ERROR : " & ex.Message
+        Finally
+            ' Closes the attachment files, which Mono's MailMessage.Dispose leaves open.
+            If Pesan IsNot Nothing Then Pesan.Attachments.Dispose()
         End Try
     End Function
 End Class
