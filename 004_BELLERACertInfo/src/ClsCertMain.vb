@@ -93,8 +93,8 @@ Label1:
 
         CertSelected = False
         chain = Nothing
+        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
         Try
-            Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
             store.Open(OpenFlags.ReadOnly)
             Dim sel As X509Certificate2Collection = store.Certificates
 
@@ -109,7 +109,6 @@ Label1:
                     x509.MoveNext()
                     cert = x509.Current
                 End If
-                store.Close()
             Else
                 cert = sel(Index)
             End If
@@ -130,6 +129,9 @@ Label1:
             CertSelected = True
         Catch ex As Exception
             RetStr = "-3"
+        Finally
+            ' Closing empties store.Certificates, but cert stays usable.
+            store.Close()
         End Try
 
 Label1:
@@ -148,6 +150,7 @@ Label1:
             Dim store1 = New X509Store(StoreName.My, StoreLocation.CurrentUser)
             store1.Open(OpenFlags.ReadOnly)
             RetLng = store1.Certificates.Count
+            store1.Close()
         Catch ex As Exception
             RetLng = -3
         End Try
