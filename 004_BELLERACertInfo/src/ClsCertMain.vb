@@ -53,7 +53,10 @@ Public Class ClsCertMain
             Dim store As Pkcs12Store
             [Alias] = ""
             store = New Pkcs12StoreBuilder().Build()
-            store.Load(New FileStream(CertFl, FileMode.Open, FileAccess.Read), CType(CertPwd, Char()))
+            ' The store does not close the file it reads, on success or on a wrong password.
+            Using pfx As New FileStream(CertFl, FileMode.Open, FileAccess.Read)
+                store.Load(pfx, CType(CertPwd, Char()))
+            End Using
             Dim enumerator As System.Collections.IEnumerator
             enumerator = store.Aliases.GetEnumerator
 

@@ -125,7 +125,10 @@ Public Class DalleRex
         Try
 
             store = New Pkcs.Pkcs12StoreBuilder().Build()
-            store.Load(New FileStream(CertFl, FileMode.Open, FileAccess.Read), CType(CertPwd, Char()))
+            '   The store does not close the file it reads, on success or on a wrong password
+            Using pfx As New FileStream(CertFl, FileMode.Open, FileAccess.Read)
+                store.Load(pfx, CType(CertPwd, Char()))
+            End Using
             enumerator = store.Aliases.GetEnumerator()
 
             While enumerator.MoveNext
