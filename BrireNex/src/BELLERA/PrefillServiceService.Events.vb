@@ -132,6 +132,38 @@ Namespace BELLERA
         
         Public Event getChargeHolderBlockDtlsCompleted As getChargeHolderBlockDtlsCompletedEventHandler
         
+        Public Event getLLPForm8ApplicantDetailsCompleted As getLLPForm8ApplicantDetailsCompletedEventHandler
+        
+        Public Event getDINDetailsNewCompleted As getDINDetailsNewCompletedEventHandler
+        
+        Public Event getCAODetailsCompleted As getCAODetailsCompletedEventHandler
+        
+        Public Event getCompanySplitDetailsCompleted As getCompanySplitDetailsCompletedEventHandler
+        
+        Public Event getChrgHolderDetailsCompleted As getChrgHolderDetailsCompletedEventHandler
+        
+        Public Event getAuthPersonIndianDetailsCompleted As getAuthPersonIndianDetailsCompletedEventHandler
+        
+        Public Event getForm1AddressDetailsCompleted As getForm1AddressDetailsCompletedEventHandler
+        
+        Public Event getAuthPersonForeignDetailsForCompanyCompleted As getAuthPersonForeignDetailsForCompanyCompletedEventHandler
+        
+        Public Event getResolutionDetailsCompleted As getResolutionDetailsCompletedEventHandler
+        
+        Public Event getForm1ADetailsCompleted As getForm1ADetailsCompletedEventHandler
+        
+        Public Event getRefundSRNDetailsCompleted As getRefundSRNDetailsCompletedEventHandler
+        
+        Public Event getProposedCompanyDetailsCompleted As getProposedCompanyDetailsCompletedEventHandler
+        
+        Public Event getCompanyDetailsForm2P6ForCINCompleted As getCompanyDetailsForm2P6ForCINCompletedEventHandler
+        
+        Public Event getCompanyFullDetailsCompleted As getCompanyFullDetailsCompletedEventHandler
+        
+        Public Event getSRNforForm2p2DetailsCompleted As getSRNforForm2p2DetailsCompletedEventHandler
+        
+        Public Event getForm2P1DetailsCompleted As getForm2P1DetailsCompletedEventHandler
+        
     End Class
     
 End Namespace
