@@ -13,7 +13,7 @@ Public Class BelleraPdfPass
     End Sub
 
     Public Function SetPassword(ByVal SrcFL As String, ByVal TargFL As String, ByVal Pass As String, ByVal DLLPass As String, Optional ByVal AdminPass As String = "", Optional ByVal PrintFlag As Boolean = True) As Boolean
-        On Error GoTo L0
+        On Error GoTo Err_SetPassword
         Dim objPdfReader As PdfReader
         Dim StampObj As PdfStamper
         Dim TargStream As FileStream
@@ -41,7 +41,7 @@ Public Class BelleraPdfPass
         TargStream.Close()
         SetPassword = True
         Exit Function
-L0:
+Err_SetPassword:
         ' Any error jumps here and is reported only as False.
         If StampObj IsNot Nothing Then StampObj.Close()
         If TargStream IsNot Nothing Then TargStream.Close()
