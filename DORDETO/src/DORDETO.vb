@@ -9,17 +9,17 @@ Public Class DORDETO
     Public Const EventsId As String = "337e7377-6d64-420a-9aab-fa53f7706e02"
 #End Region
 
-    Dim F As New FtpClient
+    Dim Ftp As New FtpClient
 
     Public Function FTPConnect(ByVal HostName As String, ByVal UserName As String, ByVal PassWd As String) As Boolean
         On Error GoTo Err_FTPConnect
 
-        F.Host = HostName
-        F.Port = 990
-        F.SecurityProtocol = FtpSecurityProtocol.Tls1OrSsl3Implicit
-        F.Open(UserName, PassWd)
+        Ftp.Host = HostName
+        Ftp.Port = 990
+        Ftp.SecurityProtocol = FtpSecurityProtocol.Tls1OrSsl3Implicit
+        Ftp.Open(UserName, PassWd)
 
-        If F.CurrentDirectory <> "" Then
+        If Ftp.CurrentDirectory <> "" Then
             FTPConnect = True
         Else
             FTPConnect = False
@@ -32,8 +32,8 @@ Err_FTPConnect:
     Public Sub FTPMakeDir(ByVal DirName As String, ByVal DirPath As String)
         On Error GoTo Err_FTPMakeDir
 
-        If Not F.Exists(DirPath & "/" & DirName) Then
-            F.MakeDirectory(DirPath & "/" & DirName)
+        If Not Ftp.Exists(DirPath & "/" & DirName) Then
+            Ftp.MakeDirectory(DirPath & "/" & DirName)
         End If
         Exit Sub
 Err_FTPMakeDir:
@@ -43,7 +43,7 @@ Err_FTPMakeDir:
     Public Sub FTPPutFile(ByVal LocalPath As String, ByVal RemotePath As String)
         On Error GoTo Err_FTPPutFile
 
-        F.PutFile(LocalPath, RemotePath, FileAction.CreateOrAppend)
+        Ftp.PutFile(LocalPath, RemotePath, FileAction.CreateOrAppend)
         Exit Sub
 Err_FTPPutFile:
         MsgBox(Err.Description)
@@ -52,7 +52,7 @@ Err_FTPPutFile:
     Public Sub FTPClose()
         On Error GoTo Err_FTPClose
 
-        F.Close()
+        Ftp.Close()
         Exit Sub
 Err_FTPClose:
         MsgBox(Err.Description)
@@ -61,20 +61,20 @@ Err_FTPClose:
     Public Function FTPGetCurDir() As String
         On Error GoTo Err_FTPGetCurDir
 
-        FTPGetCurDir = F.CurrentDirectory
+        FTPGetCurDir = Ftp.CurrentDirectory
         Exit Function
 Err_FTPGetCurDir:
         MsgBox(Err.Description)
     End Function
 
     Public Sub FTPDeleteFile(ByVal RemotePath As String)
-        On Error GoTo Err_FTPDeletePath
+        On Error GoTo Err_FTPDeleteFile
 
-        If F.Exists(RemotePath) Then
-            F.DeleteFile(RemotePath)
+        If Ftp.Exists(RemotePath) Then
+            Ftp.DeleteFile(RemotePath)
         End If
         Exit Sub
-Err_FTPDeletePath:
+Err_FTPDeleteFile:
         MsgBox(Err.Description)
     End Sub
 End Class
