@@ -20,9 +20,9 @@ Public Class NORRIDEX
 
     Public Sub GetNewHtml(ByVal strInputFile As String, ByVal strOutFile As String)
 
-        Dim C As New HtmlCleaner.CALTAVAN
+        Dim cleaner As New HtmlCleaner.CALTAVAN
 
-        C.GetMyHtml(strInputFile, strOutFile)
+        cleaner.GetMyHtml(strInputFile, strOutFile)
 
 
     End Sub
