@@ -42,7 +42,7 @@ Public Class ClsCertMain
 
         If LicInf <> "DARETOCRACKME!" Then
             RetStr = "-1"
-            GoTo Label1
+            GoTo Finish
         End If
 
         ' State is cleared before loading so that a failed load leaves nothing selected, and
@@ -81,7 +81,7 @@ Public Class ClsCertMain
             RetStr = "-3"
         End Try
 
-Label1:
+Finish:
         SelectCertificate1 = RetStr
     End Function
 
@@ -91,7 +91,7 @@ Label1:
 
         If LicInf <> "DARETOCRACKME!" Then
             RetStr = "-1"
-            GoTo Label1
+            GoTo Finish
         End If
 
         CertSelected = False
@@ -104,11 +104,11 @@ Label1:
             ' An Index of -1 shows the picker. Any other value indexes the store directly, so it
             ' should lie between 0 and GetStoreCertCount() - 1; otherwise the call returns "-3".
             If Index = -1 Then
-                Dim sel1 As X509Certificate2Collection = X509Certificate2UI.SelectFromCollection(sel, "Certificates", "Select one to sign", X509SelectionFlag.SingleSelection)
+                Dim picked As X509Certificate2Collection = X509Certificate2UI.SelectFromCollection(sel, "Certificates", "Select one to sign", X509SelectionFlag.SingleSelection)
                 ' A cancelled picker returns an empty collection, which leaves cert as Nothing and
                 ' gives "-2".
-                If sel1.Count > 0 Then
-                    Dim x509 As X509Certificate2Enumerator = sel1.GetEnumerator()
+                If picked.Count > 0 Then
+                    Dim x509 As X509Certificate2Enumerator = picked.GetEnumerator()
                     x509.MoveNext()
                     cert = x509.Current
                 End If
@@ -118,7 +118,7 @@ Label1:
 
             If cert Is Nothing Then
                 RetStr = "-2"
-                GoTo Label1
+                GoTo Finish
             End If
 
             ' The certificate is re-parsed from its DER bytes into a BouncyCastle certificate so
@@ -137,7 +137,7 @@ Label1:
             store.Close()
         End Try
 
-Label1:
+Finish:
         SelectCertificate2 = RetStr
     End Function
 
@@ -146,36 +146,36 @@ Label1:
 
         If LicInf <> "DARETOCRACKME!" Then
             RetLng = -1
-            GoTo Label1
+            GoTo Finish
         End If
 
         Try
-            Dim store1 = New X509Store(StoreName.My, StoreLocation.CurrentUser)
-            store1.Open(OpenFlags.ReadOnly)
-            RetLng = store1.Certificates.Count
-            store1.Close()
+            Dim store = New X509Store(StoreName.My, StoreLocation.CurrentUser)
+            store.Open(OpenFlags.ReadOnly)
+            RetLng = store.Certificates.Count
+            store.Close()
         Catch ex As Exception
             RetLng = -3
         End Try
 
-Label1:
+Finish:
         GetStoreCertCount = RetLng
     End Function
 
     Public Function GetMiscInfo(ByVal InfTyp As String, ByVal InfFld As String) As String
         Dim RetStr As String = ""
-        Dim retar As IList
-        Dim r2ar As IList
+        Dim items As IList
+        Dim altName As IList
         Dim i As Integer
 
         If LicInf <> "DARETOCRACKME!" Then
             RetStr = "-1"
-            GoTo Label1
+            GoTo Finish
         End If
 
         If CertSelected = False Then
             RetStr = "-2"
-            GoTo Label1
+            GoTo Finish
         End If
 
         Try
@@ -183,20 +183,20 @@ Label1:
                 Case "SUB"
                     RetStr = PdfPKCS7.GetSubjectFields(chain(0)).GetField(InfFld)
                     Try
-                        retar = PdfPKCS7.GetSubjectFields(chain(0)).GetFieldArray(InfFld)
+                        items = PdfPKCS7.GetSubjectFields(chain(0)).GetFieldArray(InfFld)
                         ' With three or more values, the last one replaces the GetField result. A
                         ' failure here keeps the GetField result.
-                        If retar.Count >= 3 Then
-                            RetStr = retar(retar.Count - 1).ToString
+                        If items.Count >= 3 Then
+                            RetStr = items(items.Count - 1).ToString
                         End If
                     Catch ex1 As Exception
                     End Try
                 Case "ISS"
                     RetStr = PdfPKCS7.GetIssuerFields(chain(0)).GetField(InfFld)
                     Try
-                        retar = PdfPKCS7.GetIssuerFields(chain(0)).GetFieldArray(InfFld)
-                        If retar.Count >= 3 Then
-                            RetStr = retar(retar.Count - 1).ToString
+                        items = PdfPKCS7.GetIssuerFields(chain(0)).GetFieldArray(InfFld)
+                        If items.Count >= 3 Then
+                            RetStr = items(items.Count - 1).ToString
                         End If
                     Catch ex1 As Exception
                     End Try
@@ -207,13 +207,13 @@ Label1:
                 Case "SERIALNUMBER"
                     RetStr = chain(0).SerialNumber.ToString
                 Case "SUBALTNAMES_EMAIL"
-                    retar = chain(0).GetSubjectAlternativeNames()
-                    For i = 0 To retar.Count - 1
-                        r2ar = retar(i)
+                    items = chain(0).GetSubjectAlternativeNames()
+                    For i = 0 To items.Count - 1
+                        altName = items(i)
                         ' General-name tag 1 is rfc822Name, the e-mail form. The first match wins,
                         ' and with no match the result is "".
-                        If r2ar.Count = 2 AndAlso r2ar(0).ToString = "1" Then
-                            RetStr = r2ar(1).ToString
+                        If altName.Count = 2 AndAlso altName(0).ToString = "1" Then
+                            RetStr = altName(1).ToString
                             Exit For
                         End If
                     Next
@@ -222,7 +222,7 @@ Label1:
             RetStr = "-3"
         End Try
 
-Label1:
+Finish:
         GetMiscInfo = RetStr
     End Function
 
