@@ -210,7 +210,7 @@ Public Class DalleRex
             Dim s As Stream = appearance.RangeStream
             sh = 0
             While True
-                sh = s.Read(buf, 0, 8192)
+                sh = s.Read(buf, 0, buf.Length)
                 If (sh <= 0) Then Exit While
                 content.Write(buf, 0, sh)
             End While
@@ -350,7 +350,6 @@ Public Class DalleRex
         Dim reader As PdfReader = New PdfReader(strFile)
         Dim ardf As IList = reader.AcroForm.Fields
 
-        Dim strRet As String = ""
         '
         '   Form elements
         '   
@@ -363,7 +362,7 @@ Public Class DalleRex
                 Return Replace(n.Name, "frm:", "")
             End If
         End If
-        Return strRet
+        Return ""
 GoErr:
         Return ""
     End Function
@@ -377,7 +376,6 @@ GoErr:
         '
         Dim reader As PdfReader = New PdfReader(strFile)
         Dim ardf As IList = reader.AcroForm.Fields
-        Dim strRet As String = ""
         Dim i As Integer
         Dim de As KeyValuePair(Of PdfName, PdfObject)
         Dim fd As PRAcroForm.FieldInformation
@@ -417,7 +415,7 @@ GoErr:
                 End If
             Next
         Next
-        Return strRet
+        Return ""
 GoErr:
         Return ""
     End Function
@@ -433,7 +431,6 @@ GoErr:
         '   load the pdf template
         '
         Dim reader As PdfReader = New PdfReader(strFlName)
-        Dim flag As Boolean = False
         '
         '   Form elements
         '   
@@ -450,7 +447,7 @@ GoErr:
             Next
         End If
 
-        Return flag
+        Return False
 GoErr:
         Return False
     End Function
