@@ -19,7 +19,7 @@ Public Class Prefill
     ''' Each result field holds the last lookup of its kind. The matching getters read it, so a
     ''' getter needs a prior successful call to setCIN, setDIN or setRSRN.
     ''' </summary>
-    Dim rdto As CompanyBlockReturnWithEmailDDto
+    Dim cinReturnDto As CompanyBlockReturnWithEmailDDto
     Dim dinReturnDto As DIN3ReturnDto
     Dim refSRNReturnDto As RefundSrnReturnDDto
 
@@ -35,9 +35,9 @@ Public Class Prefill
         ' Timeout is in milliseconds: 10000000 ms is 10000 s, about 2.8 hours.
         serv.Timeout = 10000000
         ' The result replaces the previous company record even when the lookup finds nothing.
-        rdto = serv.getCompanyDetailsNew(strCIN)
+        cinReturnDto = serv.getCompanyDetailsNew(strCIN)
         ' An empty company name means not found. In VB, Nothing also compares equal to "" here.
-        If rdto.strCompanyName = "" Then
+        If cinReturnDto.strCompanyName = "" Then
             Return False
         Else
             Return True
@@ -70,98 +70,68 @@ Public Class Prefill
 
     'Company Data
     Public Function getName() As String
-        Dim strCompanyName As String
-        strCompanyName = rdto.strCompanyName
-        Return strCompanyName
+        Return cinReturnDto.strCompanyName
     End Function
 
 
     Public Function getAddress() As String
-        Dim strCompanyAddressDetails As String
-        strCompanyAddressDetails = rdto.strCompanyAddressDetails
-        Return strCompanyAddressDetails
+        Return cinReturnDto.strCompanyAddressDetails
 
     End Function
 
     Public Function getEmail() As String
-        Dim strEmail As String
-        strEmail = rdto.strEmail
-        Return strEmail
+        Return cinReturnDto.strEmail
     End Function
 
     Public Function getGovernmentOrNot() As String
-        Dim strGovernmentOrNot As String
-        strGovernmentOrNot = rdto.strGovernmentOrNot
-        Return strGovernmentOrNot
+        Return cinReturnDto.strGovernmentOrNot
     End Function
 
     Public Function getPhone() As String
-        Dim strPhone As String
-        strPhone = rdto.strPhone
-        Return strPhone
+        Return cinReturnDto.strPhone
     End Function
 
     Public Function getPublicOrPrivate() As String
-        Dim strPublicOrPrivate As String
-        strPublicOrPrivate = rdto.strPublicOrPrivate
-        Return strPublicOrPrivate
+        Return cinReturnDto.strPublicOrPrivate
     End Function
 
     Public Function getROCCode() As String
-        Dim strROCCode As String
-        strROCCode = rdto.strROCCode
-        Return strROCCode
+        Return cinReturnDto.strROCCode
     End Function
 
     Public Function getState() As String
-        Dim strState As String
-        strState = rdto.strState
-        Return strState
+        Return cinReturnDto.strState
     End Function
 
     Public Function getSubCategory() As String
-        Dim strSubCategory As String
-        strSubCategory = rdto.strSubCategory
-        Return strSubCategory
+        Return cinReturnDto.strSubCategory
     End Function
 
     Public Function getIncDate() As String
-        Dim strIncorporationDate As String
-        strIncorporationDate = rdto.strIncorporationDate
-        Return strIncorporationDate
+        Return cinReturnDto.strIncorporationDate
     End Function
 
     'Din Data
     Public Function getDName() As String
-        Dim strName As String
-        strName = dinReturnDto.strName
-        Return strName
+        Return dinReturnDto.strName
     End Function
 
     Public Function getDFathName() As String
-        Dim strFatherName As String
-        strFatherName = dinReturnDto.strFatherName
-        Return strFatherName
+        Return dinReturnDto.strFatherName
     End Function
 
 
     Public Function getDdob() As String
-        Dim dob As String
-        dob = dinReturnDto.dob
-        Return dob
+        Return dinReturnDto.dob
     End Function
 
 
     Public Function getDInTaxPAN() As String
-        Dim strPAN As String
-        strPAN = dinReturnDto.strPAN
-        Return strPAN
+        Return dinReturnDto.strPAN
     End Function
 
     Public Function getDNationality() As String
-        Dim strNationality As String
-        strNationality = dinReturnDto.strNationality
-        Return strNationality
+        Return dinReturnDto.strNationality
     End Function
 
 
@@ -169,88 +139,62 @@ Public Class Prefill
     ''' Always returns an empty string, whatever the lookup returned.
     ''' </summary>
     Public Function getDPassportNo() As String
-        Dim stri As String
-        stri = ""
-        Return stri
+        Return ""
     End Function
 
     ''' <summary>
     ''' Always returns an empty string, whatever the lookup returned.
     ''' </summary>
     Public Function getDVoterIdCardNo() As String
-        Dim stri As String
-        stri = ""
-        Return stri
+        Return ""
     End Function
 
 
     Public Function getDAddress() As String
-        Dim strAddress As String
-        strAddress = dinReturnDto.strAddress
-        Return strAddress
+        Return dinReturnDto.strAddress
     End Function
 
     Public Function getDFName() As String
-        Dim strFirstName As String
-        strFirstName = dinReturnDto.strFirstName
-        Return strFirstName
+        Return dinReturnDto.strFirstName
     End Function
 
     Public Function getDMName() As String
-        Dim strMiddleName As String
-        strMiddleName = dinReturnDto.strMiddleName
-        Return strMiddleName
+        Return dinReturnDto.strMiddleName
     End Function
 
     Public Function getDLName() As String
-        Dim strLastName As String
-        strLastName = dinReturnDto.strLastName
-        Return strLastName
+        Return dinReturnDto.strLastName
     End Function
 
     'SRN Data
 
     Public Function getServiceDesc() As String
-        Dim strServiceDesc As String
-        strServiceDesc = refSRNReturnDto.strServiceDesc
-        Return strServiceDesc
+        Return refSRNReturnDto.strServiceDesc
     End Function
 
     Public Function getDateOfFiling() As String
-        Dim DDateOfFiling As String
-        DDateOfFiling = refSRNReturnDto.DDateOfFiling
-        Return DDateOfFiling
+        Return refSRNReturnDto.DDateOfFiling
     End Function
 
     Public Function getModeOfPayment() As String
-        Dim strModeOfPayment As String
-        strModeOfPayment = refSRNReturnDto.strModeOfPayment
-        Return strModeOfPayment
+        Return refSRNReturnDto.strModeOfPayment
     End Function
 
     Public Function getDateOfDeposit() As String
-        Dim DDateOfDeposit As String
-        DDateOfDeposit = refSRNReturnDto.DDateOfDeposit
-        Return DDateOfDeposit
+        Return refSRNReturnDto.DDateOfDeposit
     End Function
 
     Public Function getTotalAmtOfFees() As String
-        Dim FTotalAmtOfFees As String
         ' This is the only getter that converts its field to text.
-        FTotalAmtOfFees = CStr(refSRNReturnDto.FTotalAmtOfFees)
-        Return FTotalAmtOfFees
+        Return CStr(refSRNReturnDto.FTotalAmtOfFees)
     End Function
 
     Public Function getStatusOfSRN() As String
-        Dim strStatusOfSRN As String
-        strStatusOfSRN = refSRNReturnDto.strStatusOfSRN
-        Return strStatusOfSRN
+        Return refSRNReturnDto.strStatusOfSRN
     End Function
 
     Public Function getDateofStatus() As String
-        Dim DDateofStatus As String
-        DDateofStatus = refSRNReturnDto.DDateofStatus
-        Return DDateofStatus
+        Return refSRNReturnDto.DDateofStatus
     End Function
 
 End Class
