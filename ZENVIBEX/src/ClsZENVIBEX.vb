@@ -12,7 +12,7 @@ Imports System.Net.Mail
     Dim FlagAc As Boolean
     Dim FromNm As String
     Dim FromEmail As String
-    Dim MC As SmtpClient
+    Dim MailClient As SmtpClient
 
     Public Sub New()
         MyBase.New()
@@ -30,11 +30,11 @@ Imports System.Net.Mail
         End If
 
         Try
-            MC = New SmtpClient
-            MC.Credentials = New System.Net.NetworkCredential(loginUser, loginPwd)
-            MC.EnableSsl = UseSSL
-            MC.Host = SmtpSvr
-            MC.Port = SmtpPort
+            MailClient = New SmtpClient
+            MailClient.Credentials = New System.Net.NetworkCredential(loginUser, loginPwd)
+            MailClient.EnableSsl = UseSSL
+            MailClient.Host = SmtpSvr
+            MailClient.Port = SmtpPort
             FromNm = AccNm
             FromEmail = ReplyTo
             FlagAc = True
@@ -109,7 +109,7 @@ Imports System.Net.Mail
 
             Pesan.ReplyTo = New MailAddress(FromEmail, FromNm)
 
-            MC.Send(Pesan)
+            MailClient.Send(Pesan)
             SendMail = "SUCCESS"
         Catch ex As Exception
             SendMail = "ERROR : " & ex.Message
