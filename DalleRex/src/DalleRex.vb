@@ -188,31 +188,31 @@ Public Class DalleRex
             appearance.Location = SigLocation
             appearance.Acro6Layers = True
             appearance.Render = PdfSignatureAppearance.SignatureRender.NameAndDescription
-            Dim dg As New PdfSignature(PdfName.AdobePpkms, PdfName.AdbePkcs7Detached)
-            dg.Date = New PdfDate(appearance.SignDate)
-            dg.Name = PdfPKCS7.GetSubjectFields(chain2(0)).GetField("CN")
+            Dim signature As New PdfSignature(PdfName.AdobePpkms, PdfName.AdbePkcs7Detached)
+            signature.Date = New PdfDate(appearance.SignDate)
+            signature.Name = PdfPKCS7.GetSubjectFields(chain2(0)).GetField("CN")
             If appearance.Reason <> "" Then
-                dg.Reason = appearance.Reason
+                signature.Reason = appearance.Reason
             End If
             If appearance.Location <> "" Then
-                dg.Location = appearance.Location
+                signature.Location = appearance.Location
             End If
             If appearance.Contact <> "" Then
-                dg.Contact = appearance.Contact
+                signature.Contact = appearance.Contact
             End If
-            appearance.CryptoDictionary = dg
+            appearance.CryptoDictionary = signature
             Dim exc As New System.util.NullValueDictionary(Of PdfName, Integer)
             exc(PdfName.CONTENTS) = 8002
             appearance.PreClose(exc)
-            Dim sh As Integer = 0
+            Dim read As Integer = 0
             Dim buf(8191) As Byte
             Dim content As New MemoryStream()
             Dim s As Stream = appearance.RangeStream
-            sh = 0
+            read = 0
             While True
-                sh = s.Read(buf, 0, buf.Length)
-                If (sh <= 0) Then Exit While
-                content.Write(buf, 0, sh)
+                read = s.Read(buf, 0, buf.Length)
+                If (read <= 0) Then Exit While
+                content.Write(buf, 0, read)
             End While
             Dim msg As Byte() = SignMsg(content.ToArray(), card2, True)
             Dim dic As New PdfDictionary()
@@ -348,7 +348,7 @@ Public Class DalleRex
         'Create a PDFReader object to read from a PDF template file.
         '
         Dim reader As PdfReader = New PdfReader(strFile)
-        Dim ardf As IList = reader.AcroForm.Fields
+        Dim fields As IList = reader.AcroForm.Fields
 
         '
         '   Form elements
@@ -375,7 +375,7 @@ GoErr:
         'Create a PDFReader object to read from a PDF template file.
         '
         Dim reader As PdfReader = New PdfReader(strFile)
-        Dim ardf As IList = reader.AcroForm.Fields
+        Dim fields As IList = reader.AcroForm.Fields
         Dim i As Integer
         Dim de As KeyValuePair(Of PdfName, PdfObject)
         Dim fd As PRAcroForm.FieldInformation
@@ -387,8 +387,8 @@ GoErr:
         Dim fldn As String
         Dim retVal As String
 
-        For i = 0 To ardf.Count - 1
-            fd = CType(ardf.Item(i), PRAcroForm.FieldInformation)
+        For i = 0 To fields.Count - 1
+            fd = CType(fields.Item(i), PRAcroForm.FieldInformation)
             dct = fd.Info
             retVal = ""
             st = 0
