@@ -37,7 +37,7 @@ Public Class ClsCertMain
         Dim RetStr As String = ""
         Dim pk As AsymmetricKeyParameter
         Dim [Alias] As String
-        Dim ce() As X509CertificateEntry
+        Dim entries() As X509CertificateEntry
         Dim i As Integer
 
         If LicInf <> "DARETOCRACKME!" Then
@@ -67,12 +67,12 @@ Public Class ClsCertMain
                 If store.IsKeyEntry([Alias]) Then Exit While
             End While
             pk = store.GetKey([Alias]).Key
-            ce = store.GetCertificateChain([Alias])
+            entries = store.GetCertificateChain([Alias])
             ' GetMiscInfo reads only chain(0), the first certificate of the key's chain.
-            ReDim chain(ce.Length - 1)
+            ReDim chain(entries.Length - 1)
 
-            For i = 0 To ce.Length - 1
-                chain(i) = ce(i).Certificate
+            For i = 0 To entries.Length - 1
+                chain(i) = entries(i).Certificate
             Next
 
             RetStr = "1"
